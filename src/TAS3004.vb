@@ -85,6 +85,10 @@ Public Class TAS3004
                 driver_ind = 3
         End Select
 
+        For Each FCbox As TextBox In {FC1box, FC2box, FC3box, FC4box, FC5box, FC6box, FC7box}
+            FCbox.Text = FCbox_default
+        Next
+
         ' Index 6 is "Fourth Order Linkwitz-Riley". Selecting it computes the target with the
         ' default HP_LP_sel of True, which is low-pass.
         TargetSlopebox.SelectedIndex = 6
@@ -239,6 +243,28 @@ Public Class TAS3004
     End Sub
 
     ''' <summary>
+    ''' The channel's driver (Driver1 for channel 1, Driver2 for channel 2) times the stage product
+    ''' in column count times the channel's volume into Main.System_complex, and the driver level,
+    ''' that product's level and its phase into PlotData2 columns 0, 2 and 4.
+    ''' </summary>
+    Public Sub driver_summed(ByVal Biquadresponse(,) As Complex, ByVal count As Integer, ByVal driver_ind As Integer, ByVal PlotData2(,) As Double)
+        Dim slot As Integer = If(woofer_flag, 1, 0)
+        Dim volume As Complex = toComplex(10 ^ (If(woofer_flag, Main.Woofer_vol, Main.Tweeter_vol) / 20), 0)
+        Dim phases(Main.Samples - 1) As Double
+        For i As Integer = 0 To Main.Samples - 1
+            Dim total As Complex = Main.driver_with_offset(slot, i) * Biquadresponse(i, count) * volume
+            Main.System_complex(i, slot) = total
+            PlotData2(i, 0) = 20 * Math.Log10(Mag(Main.driver_with_offset(slot, i)))
+            PlotData2(i, 2) = 20 * Math.Log10(Mag(total))
+            phases(i) = 180 / Math.PI * Math.Atan2(total.Im, total.Re)
+        Next
+        If Not phasewrapflag Then phases = Phase.Phase_unwrap(phases)
+        For i As Integer = 0 To Main.Samples - 1
+            PlotData2(i, 4) = phases(i)
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Rebuilds all seven stage series and five combined series from scratch. That is 12 ×
     ''' Main.Samples points per call, which happens on every keystroke.
     ''' </summary>
@@ -271,7 +297,7 @@ Public Class TAS3004
     ''' Builds the 15-byte register payload for one stage. The woofer_flag parameter hides the field
     ''' of the same name.
     ''' </summary>
-    Public Sub biquad_out(ByVal hexcoefs, ByVal BQ, ByVal woofer_flag)
+    Public Overridable Sub biquad_out(ByVal hexcoefs, ByVal BQ, ByVal woofer_flag)
         ' Five coefficients of 6 hex digits each make 30 hex digits, which is 15 bytes, matching
         ' len "0F" in TAS3004_init. Coefficient column 3 is not sent.
         USB_comms.cmdbuf = hexcoefs(BQ, 0) + hexcoefs(BQ, 1) + hexcoefs(BQ, 2) + hexcoefs(BQ, 4) + hexcoefs(BQ, 5)

@@ -212,7 +212,7 @@ Public Class TAS3004control
         Main.Treble_level = Val(TrebleText.Text)
         Treble_Bar.Value = BassTreble_slider_max - Main.Treble_level
         USB_comms.cmdbuf = Trebletable(BassTreble_slider_max - Main.Treble_level)
-        T.Bass_level.data = Trebletable(BassTreble_slider_max - Main.Treble_level)
+        T.Treble_level.data = Trebletable(BassTreble_slider_max - Main.Treble_level)
         USB_comms.Command_code = "M"
         USB_comms.Param1 = "05"
         USB_comms.Param2 = "01"
