@@ -32,4 +32,20 @@ Public Class STA32XTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Mono_design_opens_one_window_and_a_one_channel_control()
+        Try
+            App().STA32XMono.PerformClick()
+            Dim windows As List(Of Form) = Nothing
+            Frames(Sub() windows = Design())
+            Assert.Single(windows.OfType(Of STA32X))
+            Dim control As STA328control = windows.OfType(Of STA328control).Single()
+            Assert.False(control.Chan2text.Visible)
+            Assert.Equal({"M 08 01 5C"}, Frames(Sub() control.Chan1text.Text = "2").Take(1))
+        Finally
+            App().TAS3004TwoWay.PerformClick()
+            Main.Tweeter_vol = 0
+        End Try
+    End Sub
+
 End Class
