@@ -85,10 +85,6 @@ Public Class TAS3004
                 driver_ind = 3
         End Select
 
-        For Each FCbox As TextBox In {FC1box, FC2box, FC3box, FC4box, FC5box, FC6box, FC7box}
-            FCbox.Text = FCbox_default
-        Next
-
         ' Index 6 is "Fourth Order Linkwitz-Riley". Selecting it computes the target with the
         ' default HP_LP_sel of True, which is low-pass.
         TargetSlopebox.SelectedIndex = 6
