@@ -30,9 +30,8 @@ Public Module ComplexMath
         ''' <param name="c">Complex number to multiply</param>
         ''' <param name="power">Power to raise the number to</param>
         Public Shared Operator ^(ByVal c As Complex, ByVal power As Integer) As Complex
-            ' A negative power shows the message and then carries on: the loop below does not run,
-            ' so c is returned unchanged.
-            If power < 0 Then MsgBox("power must be a positive integer")
+            ' A negative power gives the reciprocal of the matching positive power.
+            If power < 0 Then Return New Complex(1, 0) / (c ^ (-power))
             If (power = 0) Then Return New Complex(1, 0)
 
             ' a keeps the original value because c is overwritten on each pass. A power of 1 skips

@@ -215,9 +215,9 @@ Public Class I2Cdebug
             Case "EEPROM block 3"
                 block_num = 6
             Case "CPU Block 1 (F800)"
-                block_num = 254
+                block_num = &HF8
             Case "CPU Block 2 (FA00)"
-                block_num = 255
+                block_num = &HFA
         End Select
     End Sub
     Private Sub Block_select_box_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Block_select_box.SelectedIndexChanged

@@ -64,6 +64,8 @@ Public Class Load_drivers
                 If Not (FRD_file Is Nothing) Then
                     FRD_file.Close()
                 End If
+                ' A parse error leaves the reader that getFRDdata opened, so it is closed here too.
+                If FRD_streamreader IsNot Nothing Then FRD_streamreader.Close()
             End Try
         End If
 
@@ -184,15 +186,15 @@ Public Class Load_drivers
     End Sub
 
     Sub Unwrap_FRD()
-        Dim phase_values(Main.Samples - 1) As Double
+        Dim phase_values(numberofsamples + 1) As Double
 
-        For x = 0 To Main.Samples - 1
+        For x = 0 To numberofsamples + 1
             phase_values(x) = FRD_data(x, 2)
         Next
 
         phase_values = Phase.Phase_unwrap(phase_values)
 
-        For x = 0 To Main.Samples - 1
+        For x = 0 To numberofsamples + 1
             FRD_data(x, 3) = phase_values(x)
         Next
 
@@ -434,9 +436,8 @@ Public Class Load_drivers
         ' Main.Tweeter_offset into Driver1.Physical_offset.
         Driver_offset_box.Text = Main.Tweeter_offset.ToString
 
-        ' Only the button text follows Main.Tweeter_phase_sel; Driver1.norm_polarity is left as it
-        ' is.
-        If Main.Tweeter_phase_sel = True Then
+        ' The button shows Driver1's polarity, the one Offset_and_Polarity applies.
+        If Main.VALRETEC.Drivers.Driver1.norm_polarity = True Then
             Driver_phase_button.Text = "+"
         Else
             Driver_phase_button.Text = "-"

@@ -127,7 +127,7 @@ Public Class Main
     End Sub
 
     Private Sub OpenProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenProjectToolStripMenuItem.Click
-        Dim TextBox1 As System.Windows.Forms.TextBox = Nothing
+        Dim TextBox1 As System.Windows.Forms.TextBox = Me.TextBox1
 
         '-- Data to save could come from a TEXTBOX control.
         Dim objReader As New SaveFileDialog()

@@ -276,7 +276,7 @@ Public Class ST
     Public Shared Auto2 As New Register With {.reg = "0C", .len = "01", .data = "10"}
     Public Shared Auto3 As New Register With {.reg = "0D", .len = "01", .data = "00"}
     Public Shared C1Cfg As New Register With {.reg = "0E", .len = "01", .data = "00"}        'master mode, I2S, 24 bit   - byte select bit 0 (reserved) 
-    Public Shared C2Cfg As New Register With {.reg = "1F", .len = "01", .data = "40"}        'byte select bit 1 (reserved) - Output D enabled - Output D source ch2, output C, B, A enabled
+    Public Shared C2Cfg As New Register With {.reg = "0F", .len = "01", .data = "40"}        'byte select bit 1 (reserved) - Output D enabled - Output D source ch2, output C, B, A enabled
     Public Shared C3Cfg As New Register With {.reg = "10", .len = "01", .data = "80"}        'byte select bits 3,4 (reserved) - 1db per step treble and bass range
 
     Public Shared Tone As New Register With {.reg = "11", .len = "01", .data = "77"}         'bass and treble = 0db

@@ -6,7 +6,8 @@
 Public Class STA328control
 
     ''' <summary>
-    ''' The bar runs 0 to 97 and the volume is 18 minus its value, as in TAS3004control.
+    ''' The bar runs 0 to 97 and the volume is 18 minus its value, as in TAS3004control. A typed
+    ''' volume is held within the bar's range.
     ''' </summary>
     Const vol_slider_max As Integer = 18
 
@@ -24,7 +25,7 @@ Public Class STA328control
     End Sub
 
     Public Sub Chan1text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chan1text.TextChanged
-        Main.VALRETEC.Chip.Chan1volume = Val(Chan1text.Text)
+        Main.VALRETEC.Chip.Chan1volume = Math.Max(Math.Min(Val(Chan1text.Text), vol_slider_max), vol_slider_max - Chan1bar.Maximum)
         Main.Tweeter_vol = Main.VALRETEC.Chip.Chan1volume
         Chan1bar.Value = vol_slider_max - Main.Tweeter_vol
         Volume_write(ST.C1Vol, Main.Tweeter_vol)
@@ -34,7 +35,7 @@ Public Class STA328control
     End Sub
 
     Public Sub Chan2text_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chan2text.TextChanged
-        Main.VALRETEC.Chip.Chan2volume = Val(Chan2text.Text)
+        Main.VALRETEC.Chip.Chan2volume = Math.Max(Math.Min(Val(Chan2text.Text), vol_slider_max), vol_slider_max - Chan2bar.Maximum)
         Main.Woofer_vol = Main.VALRETEC.Chip.Chan2volume
         Chan2bar.Value = vol_slider_max - Main.Woofer_vol
         Volume_write(ST.C2Vol, Main.Woofer_vol)

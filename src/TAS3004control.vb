@@ -23,7 +23,7 @@ Public Class TAS3004control
     "0005C9", "000528", "000498", "000418", "0003A6", "000340", "0002E6", "000295", "00024D", "00020D", "0001D4", "0001A1", "000174", "000000"}
 
     ''' <summary>
-    ''' Holds 37 entries, indexed by 18 minus the level, so the level must stay within -18 to 18.
+    ''' Holds 37 entries, indexed by 18 minus the level, so the level is held within -18 to 18.
     ''' Level 0 picks index 18, which is "72".
     ''' </summary>
     Dim Trebletable() As String = {"01", "04", "13", "20", "2C", "36", "3F", "47", "4D", "53", "59", "5D", "62", _
@@ -57,10 +57,10 @@ Public Class TAS3004control
     Private Sub Tweetertext_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tweetertext.TextChanged
 
 
-        ' Val returns 0 for empty or non-numeric text, so clearing the box sends volume 0.
-        Main.Tweeter_vol = Val(Tweetertext.Text)
-        ' Setting Value from code does not raise Scroll, so this does not loop back. 18 minus the
-        ' volume must stay within the bar's 0 to 97 range, or the assignment throws.
+        ' Val returns 0 for empty or non-numeric text, so clearing the box sends volume 0. The
+        ' volume is held within Volumetable, 18 down to -70.
+        Main.Tweeter_vol = Math.Max(Math.Min(Val(Tweetertext.Text), vol_slider_max), vol_slider_max - Volumetable.Length + 1)
+        ' Setting Value from code does not raise Scroll, so this does not loop back.
         Tweeterbar.Value = vol_slider_max - Main.Tweeter_vol
         Call TAS3004_vol_update(Main.Tweeter_vol, Main.Woofer_vol)
         ' The device write comes first, then the Main delegates run. Tweeter uses the Chan1
@@ -109,7 +109,7 @@ Public Class TAS3004control
 
     Private Sub Woofertext_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Woofertext.TextChanged
 
-        Main.Woofer_vol = Val(Woofertext.Text)
+        Main.Woofer_vol = Math.Max(Math.Min(Val(Woofertext.Text), vol_slider_max), vol_slider_max - Volumetable.Length + 1)
         Wooferbar.Value = vol_slider_max - Main.Woofer_vol
         Call TAS3004_vol_update(Main.Tweeter_vol, Main.Woofer_vol)
 
@@ -188,7 +188,7 @@ Public Class TAS3004control
     End Sub
 
     Private Sub BassText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BassText.TextChanged
-        Main.Bass_level = Val(BassText.Text)
+        Main.Bass_level = Math.Max(Math.Min(Val(BassText.Text), BassTreble_slider_max), -BassTreble_slider_max)
         Bass_Bar.Value = BassTreble_slider_max - Main.Bass_level
 
         ' Level 0 sends Basstable(18) = "72". Level 18 sends index 0, "01".
@@ -209,7 +209,7 @@ Public Class TAS3004control
     End Sub
 
     Private Sub TrebleText_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrebleText.TextChanged
-        Main.Treble_level = Val(TrebleText.Text)
+        Main.Treble_level = Math.Max(Math.Min(Val(TrebleText.Text), BassTreble_slider_max), -BassTreble_slider_max)
         Treble_Bar.Value = BassTreble_slider_max - Main.Treble_level
         USB_comms.cmdbuf = Trebletable(BassTreble_slider_max - Main.Treble_level)
         T.Treble_level.data = Trebletable(BassTreble_slider_max - Main.Treble_level)

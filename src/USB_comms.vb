@@ -75,9 +75,12 @@ Module USB_comms
             End If
         Next
 
-        ' Without a match only the message is shown, and the code carries on with index 0, the
-        ' default of device_handle.
-        If Not device_found Then MsgBox("Could not find FT232R device")
+        ' Without a match the message is shown and nothing is sent, so no other FTDI device gets
+        ' the board's commands.
+        If Not device_found Then
+            MsgBox("Could not find FT232R device")
+            Exit Sub
+        End If
 
         desc = GetFTDeviceDescription(device_handle)
         serial1 = GetFTDeviceSerialNumber(device_handle)
@@ -149,10 +152,10 @@ Module USB_comms
                 ftstatus = Write_Data_String(Param1)
                 ftstatus = Write_Data_String(Param2)
                 token_status = False
-                Start = Microsoft.VisualBasic.DateAndTime.Timer
+                Start = DateTime.UtcNow.Ticks / TimeSpan.TicksPerSecond
                 ' The board answers with 33 bytes: a 32-byte buffer followed by one status
                 ' character.
-                While (Microsoft.VisualBasic.DateAndTime.Timer < Start + readtimeout)  '3 second timeout
+                While (DateTime.UtcNow.Ticks / TimeSpan.TicksPerSecond < Start + readtimeout)  '3 second timeout
                     ftstatus = FT_GetStatus(FT_Handle, RX_Queue, TX_Queue, status_events)
                     If (RX_Queue >= 33) Then 'wait for 33 bytes of data to be received
                         token_status = True
@@ -207,9 +210,9 @@ Module USB_comms
 
         If Command_code = "N" Then timeout = 8 '8 second timeout for save to EEPROM
 
-        Start = Microsoft.VisualBasic.DateAndTime.Timer
+        Start = DateTime.UtcNow.Ticks / TimeSpan.TicksPerSecond
         Message_length = 1
-        While (Microsoft.VisualBasic.DateAndTime.Timer < Start + timeout)
+        While (DateTime.UtcNow.Ticks / TimeSpan.TicksPerSecond < Start + timeout)
             FT_result = FT_GetStatus(FT_Handle, RX_Queue, TX_Queue, Events)
             If (RX_Queue >= Message_length) Then
                 echoflag = 1
@@ -223,7 +226,8 @@ Module USB_comms
         End If
 
         ' Everything queued is read, not only the acknowledge byte. When nothing arrived,
-        ' returnstring keeps the value from the previous exchange.
+        ' returnstring is left empty.
+        returnstring = ""
         If RX_Queue > 0 Then
             ' One spare character, and Trim strips the padding that is left over.
             returnstring = Space(RX_Queue + 1)

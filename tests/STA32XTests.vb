@@ -6,6 +6,7 @@ Public Class STA32XTests
         Assert.Equal(22, sent.Count)
         Assert.Equal("M 00 01 63", sent(0))
         Assert.Equal("M 08 01 60", sent(8))
+        Assert.Equal("M 0F 01 40", sent(15))
         Assert.Equal("M 15 01 00", sent(21))
     End Sub
 
@@ -26,6 +27,7 @@ Public Class STA32XTests
             sent = Frames(Sub() control.Chan1text.Text = "-6")
             Assert.Equal("M 08 01 6C", sent(0))
             Assert.Equal(-6, Main.Tweeter_vol)
+            Assert.Equal("M 08 01 3C", Frames(Sub() control.Chan1text.Text = "30")(0))
         Finally
             App().TAS3004TwoWay.PerformClick()
             Main.Tweeter_vol = 0

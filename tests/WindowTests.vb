@@ -21,6 +21,25 @@ Public Class WindowTests
         For i As Integer = 0 To Main.Samples - 1
             Assert.Equal(70 + i Mod 7, points(i).YValues(0), 6)
         Next
+
+        ' Twice as many rows as grid points, read through the unwrapped phase column.
+        lines = New List(Of String) From {"Freq  dB  Phase"}
+        For i As Integer = 0 To 2 * Main.Samples - 1
+            lines.Add(String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0.000} 80 90", Main.freq_low * (Main.freq_high / Main.freq_low) ^ (i / (2 * Main.Samples))))
+        Next
+        IO.File.WriteAllLines(path, lines)
+        Main.VALRETEC.Project.Processing_Options.Resampling_method = "Linear Interpolate"
+        Try
+            App().ToolStripMenuItem3.PerformClick()
+            loader = Application.OpenForms.OfType(Of Load_drivers).Last()
+            loader.getFRDdata("Chan1", path)
+            loader.Close()
+            For i As Integer = 0 To Main.Samples - 1
+                Assert.Equal(90, Main.driver_data(0, Load_drivers.resampled_phase, i), 6)
+            Next
+        Finally
+            Main.VALRETEC.Project.Processing_Options = New Proc_spec
+        End Try
     End Sub
 
     <Fact>
