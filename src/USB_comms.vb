@@ -168,10 +168,12 @@ Module USB_comms
                     ackreceived = "No Acknowledge"
                 End If
 
+                ' With no reply, cmdbuf and returnstring are left empty.
+                cmdbuf = ""
+                returnstring = ""
                 If RX_Queue > 0 Then
 
                     ftstatus = Read_Data_Bytes(33)
-                    cmdbuf = ""
                     ' Bytes 0 to 31 become cmdbuf and byte 32 goes to returnstring.
                     For FT_device_index = 0 To 32 - 1
                         cmdbuf = cmdbuf & Microsoft.VisualBasic.Chr(FT_In_Buffer(FT_device_index))
