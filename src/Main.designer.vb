@@ -27,11 +27,11 @@ Partial Class Main
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenProjectToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CloseProjectToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SaveProjectToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveDataToBoardToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IntoBank1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IntoBank2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadDriverDataToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoadResponseFileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DSP_ConfigurationMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -144,7 +144,7 @@ Partial Class Main
         '
         'FileToolStripMenuItem1
         '
-        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenProjectToolStripMenuItem1, Me.CloseProjectToolStripMenuItem, Me.SaveDataToBoardToolStripMenuItem, Me.ToolStripMenuItem3, Me.LoadResponseFileToolStripMenuItem, Me.ExitToolStripMenuItem1})
+        Me.FileToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenProjectToolStripMenuItem1, Me.SaveProjectToolStripMenuItem1, Me.SaveDataToBoardToolStripMenuItem, Me.LoadDriverDataToolStripMenuItem, Me.LoadResponseFileToolStripMenuItem, Me.ExitToolStripMenuItem1})
         Me.FileToolStripMenuItem1.Name = "FileToolStripMenuItem1"
         Me.FileToolStripMenuItem1.Size = New System.Drawing.Size(37, 20)
         Me.FileToolStripMenuItem1.Text = "File"
@@ -155,11 +155,11 @@ Partial Class Main
         Me.OpenProjectToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
         Me.OpenProjectToolStripMenuItem1.Text = "Open Project"
         '
-        'CloseProjectToolStripMenuItem
+        'SaveProjectToolStripMenuItem1
         '
-        Me.CloseProjectToolStripMenuItem.Name = "CloseProjectToolStripMenuItem"
-        Me.CloseProjectToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
-        Me.CloseProjectToolStripMenuItem.Text = "Save Project"
+        Me.SaveProjectToolStripMenuItem1.Name = "SaveProjectToolStripMenuItem1"
+        Me.SaveProjectToolStripMenuItem1.Size = New System.Drawing.Size(174, 22)
+        Me.SaveProjectToolStripMenuItem1.Text = "Save Project"
         '
         'SaveDataToBoardToolStripMenuItem
         '
@@ -180,11 +180,11 @@ Partial Class Main
         Me.IntoBank2ToolStripMenuItem.Size = New System.Drawing.Size(133, 22)
         Me.IntoBank2ToolStripMenuItem.Text = "into Bank 2"
         '
-        'ToolStripMenuItem3
+        'LoadDriverDataToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(174, 22)
-        Me.ToolStripMenuItem3.Text = "Load Driver Data"
+        Me.LoadDriverDataToolStripMenuItem.Name = "LoadDriverDataToolStripMenuItem"
+        Me.LoadDriverDataToolStripMenuItem.Size = New System.Drawing.Size(174, 22)
+        Me.LoadDriverDataToolStripMenuItem.Text = "Load Driver Data"
         '
         'LoadResponseFileToolStripMenuItem
         '
@@ -909,7 +909,7 @@ Partial Class Main
     Friend WithEvents InstructionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenProjectToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CloseProjectToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveProjectToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SaveDataToBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IntoBank1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IntoBank2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -929,7 +929,7 @@ Partial Class Main
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AudioDevelopersRoadmapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TutorialToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoadDriverDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Setup As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ColorSchemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResistorColorCodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

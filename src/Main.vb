@@ -90,18 +90,18 @@ Public Class Main
         tips.SetToolTip(Me.PictureBox1, "Click to update the driver data")
         tips.SetToolTip(Me.Button1, "Start the design")
 
-        Dim testing As Integer
+        Dim i As Integer
         ' This must run first, since it reloads Samples and Frequency from the project options
         ' that the loop bound below depends on.
         Init_Processing()
-        For testing = 0 To Samples - 1
+        For i = 0 To Samples - 1
             For j As Integer = 0 To maxdrivers - 1
                 ' The value (1, 0) is unity gain at zero phase, so channels with no loaded driver
                 ' data start flat.
-                driver_complex(j, testing) = toComplex(1, 0)
-                driver_with_offset(j, testing) = toComplex(1, 0)
+                driver_complex(j, i) = toComplex(1, 0)
+                driver_with_offset(j, i) = toComplex(1, 0)
 
-                System_complex(testing, j) = toComplex(1, 0)
+                System_complex(i, j) = toComplex(1, 0)
 
             Next
         Next
@@ -165,7 +165,7 @@ Public Class Main
 
     End Sub
 
-    Sub ToolStripMenuItem3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Sub LoadDriverDataToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LoadDriverDataToolStripMenuItem.Click
         Dim Loader As New Load_drivers
 
         Loader.Show()
@@ -181,11 +181,11 @@ Public Class Main
         System_Del.Invoke()
     End Sub
 
-    Private Sub CloseProjectToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseProjectToolStripMenuItem.Click
+    Private Sub SaveProjectToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveProjectToolStripMenuItem1.Click
         Dim ser As XmlSerializer = New XmlSerializer(GetType(Project_XML))
         Dim wtr As StreamWriter
-        ' This handler is bound to the menu entry labelled "Save Project". It always writes
-        ' VALRETEC_proj.xml in My Documents, replacing any earlier file of that name.
+        ' This always writes VALRETEC_proj.xml in My Documents, replacing any earlier file of that
+        ' name.
         wtr = New StreamWriter(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\VALRETEC_proj.xml")
         ser.Serialize(wtr, VALRETEC)
         wtr.Close()
@@ -438,30 +438,28 @@ Public Class Main
         VALRETEC.Drivers.Driver3.filter_init = "LPF"
     End Sub
 
-    Private Sub I2CDebugToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2CDebug_MenuItem1.Click
+    Private Sub I2CDebug_MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2CDebug_MenuItem1.Click
         Dim i2cdbg As New I2Cdebug
         i2cdbg.ShowDialog()
     End Sub
 
-    Private Sub WriteMemoryToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteMemory_MenuItem1.Click
+    Private Sub WriteMemory_MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WriteMemory_MenuItem1.Click
         Dim mem_entry As New Block_entry
         mem_entry.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toggle_Blocks.Click
+    Private Sub Toggle_Blocks_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Toggle_Blocks.Click
         Dim blknotes As New Block_notes
         blknotes.ShowDialog()
     End Sub
 
     Private Sub IntoBank1ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntoBank1ToolStripMenuItem.Click
-        Dim Bank1 As Integer = &H0
-        Write_TAS3004state_to_Bank(Bank1)
+        Write_TAS3004state_to_Bank(&H0)
 
     End Sub
 
     Private Sub IntoBank2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntoBank2ToolStripMenuItem.Click
-        Dim Bank2 As Integer = &H80
-        Write_TAS3004state_to_Bank(Bank2)
+        Write_TAS3004state_to_Bank(&H80)
 
     End Sub
 
@@ -523,8 +521,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub Resolution_and_Range_Item_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Resolution_and_Range.Click
-        Dim disp_setup As New Proc_Options
+    Private Sub Resolution_and_Range_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Resolution_and_Range.Click
         Proc_Options.ShowDialog()
     End Sub
 
@@ -571,8 +568,9 @@ Public Class Main
         If Response_window_open = False Then
             'reserve process, start response, crossover windows, and for the amp-- EQ for each channel.
             Dim Resp As New Systemview
-            ' Response_window_open is shared with ToolStripMenuItem3_Click, so both paths reuse
-            ' one Systemview and System_Del. This class never sets the flag back to False.
+            ' Response_window_open is shared with LoadDriverDataToolStripMenuItem_Click, so both
+            ' paths reuse one Systemview and System_Del. This class never sets the flag back to
+            ' False.
             System_Del = AddressOf Resp.Updateit
             Resp.Show()
             Response_window_open = True

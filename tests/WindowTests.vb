@@ -10,7 +10,7 @@ Public Class WindowTests
         Next
         IO.File.WriteAllLines(path, lines)
 
-        App().ToolStripMenuItem3.PerformClick()
+        App().LoadDriverDataToolStripMenuItem.PerformClick()
         Dim loader As Load_drivers = Application.OpenForms.OfType(Of Load_drivers).Last()
         loader.getFRDdata("Chan1", path)
         loader.Close()
@@ -30,7 +30,7 @@ Public Class WindowTests
         IO.File.WriteAllLines(path, lines)
         Main.VALRETEC.Project.Processing_Options.Resampling_method = "Linear Interpolate"
         Try
-            App().ToolStripMenuItem3.PerformClick()
+            App().LoadDriverDataToolStripMenuItem.PerformClick()
             loader = Application.OpenForms.OfType(Of Load_drivers).Last()
             loader.getFRDdata("Chan1", path)
             loader.Close()
