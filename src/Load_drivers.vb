@@ -10,7 +10,7 @@ Public Class Load_drivers
 
     Public Const resampled_amp = 0
     Public Const resampled_phase = 1
-    Const maxFRDsamples As Integer = 2100 'maximum samples per RDF
+    Const maxFRDsamples As Integer = 2100 'maximum samples per FRD
     ''' <summary>
     ''' Columns: 0 frequency, 1 amplitude in dB, 2 phase in degrees, 3 unwrapped phase. Data starts
     ''' at row 1.
@@ -114,13 +114,13 @@ Public Class Load_drivers
         ' out-of-range error, which reaches the message box in Open_Driver_File_Click.
         Dim TwoD(121) As Integer, OneD(121) As Integer
 
-        For index = 0 To 2100 'zero array
+        For index = 0 To maxFRDsamples 'zero array
             FRD_data(index, 0) = 0
             FRD_data(index, 1) = 0
             FRD_data(index, 2) = 0
         Next
 
-        For index = 1 To 2100
+        For index = 1 To maxFRDsamples
             For x = 1 To Len(linebuf)
                 If (Mid(linebuf, x, 1) >= "0" And Mid(linebuf, x, 1) <= "9") Or Mid(linebuf, x, 1) = "." Or Mid(linebuf, x, 1) = "-" Then
                     TwoD(x) = 1
@@ -227,8 +227,8 @@ Public Class Load_drivers
             startnumber = (x - 1)
 
             'pick the resampling technique from the project options
-            Main.driver_data(driver_index, resampled_amp, current_ind) = CDbl(interpolate_amp(FRD_data, closestfreq))
-            Main.driver_data(driver_index, resampled_phase, current_ind) = CDbl(interpolate_phase(FRD_data, closestfreq))
+            Main.driver_data(driver_index, resampled_amp, current_ind) = interpolate_amp(FRD_data, closestfreq)
+            Main.driver_data(driver_index, resampled_phase, current_ind) = interpolate_phase(FRD_data, closestfreq)
 
             'vector sum
             Main.driver_data(driver_index, resampled_amp, current_ind) = 10 ^ (Main.driver_data(driver_index, resampled_amp, current_ind) / 20) 'convert to linear
@@ -272,7 +272,7 @@ Public Class Load_drivers
 
     End Function
     Sub Offset_and_Polarity()
-        Dim normalized_phase As Double
+        Dim angular_frequency As Double
         Dim tempoffset As Double
         Dim tempoffsetpolarity As Double
         Dim tempdriver As ComplexMath.Complex
@@ -304,12 +304,12 @@ Public Class Load_drivers
         End Select
 
         For x = 0 To Main.Samples - 1
-            ' Angular frequency, not a phase: 1000 Hz gives about 6283.2 rad/s.
-            normalized_phase = Main.Frequency(x) * 2 * Math.PI                 'freq in rads/second
+            ' 1000 Hz gives about 6283.2 rad/s.
+            angular_frequency = Main.Frequency(x) * 2 * Math.PI                 'freq in rads/second
             ' The delay term grows linearly with frequency: angular frequency times the summed
-            ' offset divided by 13560, in radians. Reversed polarity adds pi, which multiplies the
-            ' response by -1.
-            tempdriver = ComplexMath.Exp(ComplexMath.toComplex(0, (normalized_phase * tempoffset / 13560 + tempoffsetpolarity)))   'phase shift for offset
+            ' offset divided by the speed of sound, in radians. Reversed polarity adds pi, which
+            ' multiplies the response by -1.
+            tempdriver = ComplexMath.Exp(ComplexMath.toComplex(0, (angular_frequency * tempoffset / Main.speedofsound + tempoffsetpolarity)))   'phase shift for offset
             Main.driver_with_offset(driver_index, x) = Main.driver_complex(driver_index, x) * tempdriver  'and apply offset
         Next
     End Sub
@@ -381,7 +381,7 @@ Public Class Load_drivers
 
     End Sub
 
-    Sub Driver_phase_button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Driver_phase_button.Click
+    Sub Driver_phase_button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Driver_phase_button.Click
 
         Select Case driver_index
             Case 0
@@ -520,9 +520,8 @@ Public Class Load_drivers
 
     Private Sub Analyze_Phase_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Analyze_Phase_Button.Click
 
-        Dim temp As Double = Phase.Min_Phase(Me.driver_index)
         ' Str adds a leading space to positive values.
-        Calculated_Offset_Text.Text = Str(Math.Round(temp, 2))
+        Calculated_Offset_Text.Text = Str(Math.Round(Phase.Min_Phase(Me.driver_index), 2))
     End Sub
 
 End Class
