@@ -47,7 +47,7 @@ Public Class TAS3004
     ''' </summary>
     Public HP_LP_sel As Boolean = True
     ''' <summary>
-    ''' When True, biquad_out uses the Woofer (left) register addresses. Form1_Load sets driver_ind
+    ''' When True, biquad_out uses the Woofer (left) register addresses. TAS3004_Load sets driver_ind
     ''' from the group title but does not set this flag.
     ''' </summary>
     Public woofer_flag As Boolean
@@ -68,7 +68,7 @@ Public Class TAS3004
     ''' Setting SelectedIndex below raises the change handlers, so the stages are calculated during
     ''' load.
     ''' </summary>
-    Public Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Public Sub TAS3004_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Must run before any stage handler fires, so every response column starts at unity.
         init_Biquad_response()
@@ -195,7 +195,7 @@ Public Class TAS3004
     ''' CheckedChanged also fires when a button is unchecked. These handlers do not test Checked, so
     ''' the flag ends with the value of whichever handler ran last.
     ''' </summary>
-    Public Sub ChartPhasebutton_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Phase_on_button.CheckedChanged
+    Public Sub Phase_on_button_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Phase_on_button.CheckedChanged
         phasewrapflag = False
     End Sub
 
@@ -1099,11 +1099,11 @@ Public Class TAS3004
 
 
         ' 4 + 2 + 18 + 8 = 32 digits. The right mixer gain continues on the next row.
-        edata(0) = "2A00" + MCR.data + Mixer_Left_Gain.data + Mid(Mixer_Right_Gain.data, 1, 8)
+        edata(0) = signature + ID_Byte + MCR.data + Mixer_Left_Gain.data + Mid(Mixer_Right_Gain.data, 1, 8)
         edata(1) = Mid(Mixer_Right_Gain.data, 9) + DRC.data + Bass_level.data + Treble_level.data + Mid(Volume.data, 1, 6)
-        edata(2) = Mid(Volume.data, 7) + Mid("0000000000000000000000000000", 1, 26)
+        edata(2) = Mid(Volume.data, 7) + Mid(Dummy_Bytes, 1, 26)
         ' Mid is one-based. This takes two zero digits, then all 30 digits of Left_Biquad_0.
-        edata(3) = Mid("0000000000000000000000000000", 25, 2) + Left_Biquad_0.data
+        edata(3) = Mid(Dummy_Bytes, 25, 2) + Left_Biquad_0.data
         edata(4) = Left_Biquad_1.data + Mid(Left_Biquad_2.data, 1, 2)
         ' Left_Biquad_2 straddles two rows. Its first 2 digits end the previous row, and digits 3
         ' to 30 (28) start this one, followed by 4 digits of Left_Biquad_3.
@@ -1111,8 +1111,8 @@ Public Class TAS3004
         edata(6) = Mid(Left_Biquad_3.data, 5, 26) + Mid(Left_Biquad_4.data, 1, 6)
         edata(7) = Mid(Left_Biquad_4.data, 7, 24) + Mid(Left_Biquad_5.data, 1, 8)
         edata(8) = Mid(Left_Biquad_5.data, 9, 22) + Mid(Left_Biquad_6.data, 1, 10)
-        edata(9) = Mid(Left_Biquad_6.data, 11, 20) + "7272" + Mid("5062727E848C", 1, 8)
-        edata(10) = Mid("5062727E848C", 9, 4) + "6272787E868E" + Mid("000000000000000000000000000000", 1, 16)
+        edata(9) = Mid(Left_Biquad_6.data, 11, 20) + Bass_data + Treble_data + Mid(Bass_break, 1, 8)
+        edata(10) = Mid(Bass_break, 9, 4) + Treble_break + Mid(Bass_delta1, 1, 16)
         ' Rows 11 to 23 are all zeros.
         edata(11) = "00000000000000000000000000000000"
         edata(12) = "00000000000000000000000000000000"

@@ -132,8 +132,8 @@ Public Class TAS3004control
 
         ' Woofer bytes go first, then tweeter bytes: 12 hex characters, which is 6 bytes. With
         ' both volumes at 0 this sends "010000010000".
-        USB_comms.cmdbuf = Volumetable(18 - wvol) & Volumetable(18 - tvol)
-        T.Volume.data = Volumetable(18 - wvol) & Volumetable(18 - tvol)
+        USB_comms.cmdbuf = Volumetable(vol_slider_max - wvol) & Volumetable(vol_slider_max - tvol)
+        T.Volume.data = Volumetable(vol_slider_max - wvol) & Volumetable(vol_slider_max - tvol)
         USB_comms.Command_code = "M"
         USB_comms.Param1 = "04"
         ' In every write on this form Param2 equals the byte count of cmdbuf: 06 here, 01 for one
@@ -146,7 +146,7 @@ Public Class TAS3004control
 
 
 
-    Private Sub Deemphasis_on_button_checked(ByVal sender As Object, ByVal e As System.EventArgs) Handles Deemphasis_on_button.CheckedChanged
+    Private Sub Deemphasis_on_button_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Deemphasis_on_button.CheckedChanged
         Dim temp As Integer
 
         If Deemphasis_on_button.Checked = True Then
@@ -159,7 +159,7 @@ Public Class TAS3004control
             Else
                 temp = temp Or &H8
             End If
-            T.Analog_Control.data = Hex2digits((temp))
+            T.Analog_Control.data = Hex2digits(temp)
             USB_comms.cmdbuf = T.Analog_Control.data
             USB_comms.Command_code = "M"
             USB_comms.Param1 = "40"
@@ -176,7 +176,7 @@ Public Class TAS3004control
             ' &HF3 clears both de-emphasis bits, &H4 and &H8, and keeps the rest. "86" becomes
             ' "82".
             temp = gethex(T.Analog_Control.data) And &HF3
-            T.Analog_Control.data = Hex2digits((temp))
+            T.Analog_Control.data = Hex2digits(temp)
             USB_comms.cmdbuf = T.Analog_Control.data
             USB_comms.Command_code = "M"
             USB_comms.Param1 = "40"
@@ -226,10 +226,8 @@ Public Class TAS3004control
 
     End Sub
     Public Function gethex(ByVal hexstring) As Integer
-        Dim temp As Integer
         ' Reads only the first two characters as a hex byte. "86" gives 16*8 + 6 = 134.
-        temp = 16 * (Val("&H" & Mid(hexstring, 1, 1))) + Val("&H" & Mid(hexstring, 2, 1))
-        Return temp
+        Return 16 * (Val("&H" & Mid(hexstring, 1, 1))) + Val("&H" & Mid(hexstring, 2, 1))
 
     End Function
 
