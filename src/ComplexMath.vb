@@ -90,8 +90,7 @@ Public Module ComplexMath
     ''' <param name="y">Imaginary portion</param>
     ''' <returns>x+yi</returns>
     Public Function toComplex(ByVal x As Double, ByVal y As Double) As Complex
-        Dim a As New Complex(x, y)
-        Return a
+        Return New Complex(x, y)
     End Function
     ''' <summary>
     ''' returns imaginary portion of complex number
@@ -128,8 +127,7 @@ Public Module ComplexMath
     ''' <remarks>e^(a+bi) = e^(a) [ Cos(b) + i* sin(b) ]</remarks>
     Public Function Exp(ByVal c As Complex) As Complex
         ' Example: e^(i*pi) gives about -1+0i.
-        Dim a As Complex = New Complex(Math.Exp(c.Re) * Math.Cos(c.Im), Math.Exp(c.Re) * Math.Sin(c.Im))
-        Return a
+        Return New Complex(Math.Exp(c.Re) * Math.Cos(c.Im), Math.Exp(c.Re) * Math.Sin(c.Im))
     End Function
 
 End Module

@@ -28,7 +28,7 @@ Public Class I2Cdebug
     ''' Picking a command sends it at once, just as Send Command does. S and L only set parameters
     ''' here and send nothing.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Command.SelectedIndexChanged
+    Private Sub I2C_Command_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles I2C_Command.SelectedIndexChanged
         ' Choosing "T,3 - Clear EEPROM" sends nothing here. Only Send Command issues T.
         Select Case I2C_Command.SelectedIndex
             Case 0 '"? - Dead or alive--returns ""!""",
@@ -67,7 +67,7 @@ Public Class I2Cdebug
                 Acknowledge.Text = USB_comms.ackreceived
             Case 6 '"L - display EEPROM contents",
                 USB_comms.Command_code = "L"
-                USB_comms.Param1 = CStr(block_num)
+                USB_comms.Param1 = block_num
             Case 7 '"P - Port B (relays)",
                 USB_comms.Command_code = "P"
                 ' Only the first two characters of the buffer are sent. An empty buffer sends "".

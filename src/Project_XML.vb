@@ -338,7 +338,7 @@ End Class
 '0CH 10
 '0DH 00
 '0EH 00 master mode, I2S, 24 bit   - byte select bit 0 (reserved) 
-'1FH 40 byte select bit 1 (reserved) - Output D enabled - Output D source ch2, output C, B, A enabled
+'0FH 40 byte select bit 1 (reserved) - Output D enabled - Output D source ch2, output C, B, A enabled
 '10H 80 byte select bits 3,4 (reserved) - 1db per step treble and bass range
 
 '11H 77 bass and treble = 0db
